@@ -72,7 +72,7 @@ Again:
         V = Q / A
         K = KS
         Call FrictF()
-        FS = F * Q * Q / (78.480008 * A * A * RH)
+        FS = F * Q * Q / (8.0 * G * A * A * RH)
     End Sub
 
     Private Sub FrictF()
