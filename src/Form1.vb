@@ -97,7 +97,6 @@ Start:
         F = FNEW
         'If the difference is more than 0.5%, repeat iteration.
         If DIFF > 0.005 Then GoTo Start
-        F = FNEW
     End Sub
 
     Private Sub btnCopy_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCopy.Click
